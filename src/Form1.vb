@@ -38,7 +38,7 @@ Public Class Form1
             Return
         End If
         ' setting up a working directory for later file creation and deletion
-        WorkingDirectory = Directory.GetCurrentDirectory()
+        WorkingDirectory = Path.GetDirectoryName(filePath)
 
         ' empty the template file because it has to be clean
         My.Computer.FileSystem.WriteAllText(WorkingDirectory & "\template.txt", String.Empty, False)
@@ -599,10 +599,9 @@ Public Class Form1
         End Try
         Try
 
-            ' Backup and replacement act on unit_stats_land in WorkingDirectory, which is the
-            ' current directory at scan time and not the folder picked in the dialog. The original
-            ' is deleted first. If that delete fails, the copy and the template delete are
-            ' skipped.
+            ' Backup and replacement act on unit_stats_land in WorkingDirectory, the folder of the
+            ' file picked in the dialog. The original is deleted first. If that delete fails, the
+            ' copy and the template delete are skipped.
             My.Computer.FileSystem.DeleteFile(WorkingDirectory & "\unit_stats_land")
             My.Computer.FileSystem.CopyFile(WorkingDirectory & "\template", WorkingDirectory & "\unit_stats_land")
             My.Computer.FileSystem.DeleteFile(WorkingDirectory & "\template")
