@@ -226,14 +226,14 @@ Public Class Form1
             ' unknown 45 + unknown 46
             test.Write(r.ReadInt32() & ",")
             test.Write(r.ReadInt32() & ",")
-            ' unknown 47-53 (everything Float)
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
-            test.Write(r.ReadSingle() & ",")
+            ' unknown 47-53 (everything Float), quoted so that a decimal comma stays in its field
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
+            test.Write("""" & r.ReadSingle() & """,")
             ' unknown 54-63
             test.Write(r.ReadInt32() & ",")
             test.Write(r.ReadInt32() & ",")
@@ -257,7 +257,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reads one length-prefixed string and appends it plus a comma to the template. Each character
+    ''' Reads one length-prefixed string and appends it to the template in double quotes, each quote
+    ''' in it doubled, plus a comma, so that commas and quotes stay in the field. Each character
     ''' is followed by one more byte, which the second ReadChar consumes and drops. A length of zero
     ''' or less reads nothing and yields an empty field.
     ''' </summary>
@@ -277,7 +278,7 @@ Public Class Form1
                 End
             End Try
         Next
-        test.Write(output & ",")
+        test.Write("""" & output.Replace("""", """""") & """,")
     End Sub
     Public Sub PopulateGrid()
         ' Without a template.txt the grid is left unchanged.

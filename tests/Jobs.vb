@@ -2,8 +2,8 @@
 Public Class Jobs
     Inherits FormTest
 
-    Private Const Inf As String = "1,Inf,10,20,30,Arm,1,Off,0,,B,U3,U4,U5,6,S7,8,1,G,0,,1,A,2,1,2,3,4,1,x,0,,0,,1,y,7,0,,1,z,41,42,43,44,Am,0,,48,1,q,S51,52,53,54,55,S56,57,58,S59,S60,61,62,0.5,1.5,2.5,3.5,4.5,5.5,6.5,70,71,72,73,74,75,76,77,78,79,80"
-    Private Const Cav As String = "2,Cav,10,20,30,Arm,0,,0,,B,U3,U4,U5,6,S7,8,1,G,0,,0,,1,1,2,3,,1,x,0,,0,,1,y,7,0,,1,z,41,42,43,44,Am,0,,48,1,q,S51,52,53,54,55,S56,57,58,S59,S60,61,62,0.5,1.5,2.5,3.5,4.5,5.5,6.5,70,71,72,73,74,75,76,77,78,79,80"
+    Private Const Inf As String = "1,""Inf"",10,20,30,""Arm"",1,""Off"",0,,""B"",""U3"",""U4"",""U5"",6,""S7"",8,1,""G"",0,,1,""A"",2,1,2,3,4,1,""x"",0,,0,,1,""y"",7,0,,1,""z"",41,42,43,44,""Am"",0,,48,1,""q"",""S51"",52,53,54,55,""S56"",57,58,""S59"",""S60"",61,62,""0.5"",""1.5"",""2.5"",""3.5"",""4.5"",""5.5"",""6.5"",70,71,72,73,74,75,76,77,78,79,80"
+    Private Const Cav As String = "2,""Cav"",10,20,30,""Arm"",0,,0,,""B"",""U3"",""U4"",""U5"",6,""S7"",8,1,""G"",0,,0,,1,1,2,3,,1,""x"",0,,0,,1,""y"",7,0,,1,""z"",41,42,43,44,""Am"",0,,48,1,""q"",""S51"",52,53,54,55,""S56"",57,58,""S59"",""S60"",61,62,""0.5"",""1.5"",""2.5"",""3.5"",""4.5"",""5.5"",""6.5"",70,71,72,73,74,75,76,77,78,79,80"
 
     <Fact>
     Public Sub StartLoadsEachRecordIntoTheGridThroughTemplate()
@@ -11,7 +11,7 @@ Public Class Jobs
 
         Assert.Single(Answered)
         Assert.Equal({Inf, Cav}, File.ReadAllLines(Path.Combine(Folder, "template.txt")))
-        Assert.Equal({Inf, Cav}, Grid(Main).Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+        Assert.Equal({Inf, Cav}.Select(Function(line) line.Replace("""", "")), Grid(Main).Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
         Assert.True(Grid(Main).Enabled)
     End Sub
 
@@ -19,6 +19,17 @@ Public Class Jobs
     Public Sub SaveWritesTheEditedCellAfterBackingUpTheOldFile()
         Dim file As String = Land(Record("Inf", 2, 1), Record("Cav", 1, 0))
         Dim original As Byte() = IO.File.ReadAllBytes(file)
+        ' The floats go through the grid as "0,5" in a culture with a decimal comma.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            SaveTwiceAndOnceMore(file, original)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    Private Sub SaveTwiceAndOnceMore(file As String, original As Byte())
         Main = Start(file)
         Grid(Main).Item(2, 0).Value = "99"
 

@@ -16,10 +16,11 @@ Public Class ReadRules
     End Sub
 
     <Fact>
-    Public Sub UnparsableTemplateLineGivesItsMessageAndKeepsTheRowsBefore()
-        Main = Start(Land(Record("Inf", 2, 1), Record("""Bad", 2, 1), Record("Cav", 1, 0)), "OK")
+    Public Sub QuotesAndCommaInAStringStayInItsCell()
+        Main = Start(Land(Record("Inf", 2, 1), Record("""Bad"", ok", 2, 1), Record("Cav", 1, 0)))
 
-        Assert.Equal(2, Answered.Count)
-        Assert.Equal("Inf", Assert.Single(Grid(Main).Rows.Cast(Of DataGridViewRow)).Cells(1).Value)
+        Assert.Single(Answered)
+        Assert.Equal({"Inf", """Bad"", ok", "Cav"}, Grid(Main).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+        Assert.Equal("80", Grid(Main).Rows(1).Cells(80).Value)
     End Sub
 End Class
