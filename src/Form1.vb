@@ -594,8 +594,9 @@ Public Class Form1
             MsgBox("Made a backup of the old unit_stats_land", , "Backup")
         Catch ex3 As Exception
             ' CopyFile without overwrite throws when the .bak file already exists. The fallback
-            ' appends the hour and minute without padding, so 9:05 gives "unit_stats_land.bak95".
-            My.Computer.FileSystem.CopyFile(WorkingDirectory & "\unit_stats_land", WorkingDirectory & "\unit_stats_land.bak" & My.Computer.Clock.LocalTime.Hour & My.Computer.Clock.LocalTime.Minute)
+            ' appends the hour and minute without padding, so 9:05 gives "unit_stats_land.bak95",
+            ' and replaces a backup of that name from an earlier save in the same minute.
+            My.Computer.FileSystem.CopyFile(WorkingDirectory & "\unit_stats_land", WorkingDirectory & "\unit_stats_land.bak" & My.Computer.Clock.LocalTime.Hour & My.Computer.Clock.LocalTime.Minute, True)
             MsgBox("Made a backup of the old unit_stats_land with the name """ & WorkingDirectory & "\unit_stats_land.bak" & My.Computer.Clock.LocalTime.Hour & My.Computer.Clock.LocalTime.Minute & ".", , "Backup")
         End Try
         Try

@@ -50,6 +50,12 @@ Public Class Jobs
         Choose(Main, "SpeichernToolStripMenuItem")
         Assert.Equal(saved, IO.File.ReadAllBytes(Directory.GetFiles(Folder, "unit_stats_land.bak*").Single(Function(name) Not name.EndsWith(".bak"))))
         Assert.Equal(original, IO.File.ReadAllBytes(file & ".bak"))
+
+        ' A third save in the same minute replaces the timed backup of that minute.
+        Answer("OK")
+        Choose(Main, "SpeichernToolStripMenuItem")
+        Assert.Equal({"Backup"}, Answered)
+        Assert.Equal(saved, IO.File.ReadAllBytes(file))
     End Sub
 
     <Fact>
