@@ -300,6 +300,7 @@ Public Class Form1
                     Tab.Enabled = True
                 Catch ex1 As Microsoft.VisualBasic.FileIO.MalformedLineException
                     MsgBox("Line " & ex1.Message & "is not valid process aborted.")
+                    reader.Close()
                     Return
                 End Try
             End While
