@@ -4,9 +4,8 @@ Imports System.IO
 ''' back into the same binary layout. A backup is made before the database file is replaced.
 ''' </summary>
 Public Class Form1
-    ' test Debug stuff
-    Dim test As StreamWriter
-    Dim testreader As StreamReader
+    ' template.txt, the CSV working file
+    Dim templateWriter As StreamWriter
     ' original Database
     Dim source As FileStream
     Dim r As BinaryReader
@@ -44,7 +43,7 @@ Public Class Form1
         My.Computer.FileSystem.WriteAllText(WorkingDirectory & "\template.txt", String.Empty, False)
 
         ' template file
-        test = New System.IO.StreamWriter(WorkingDirectory & "\template.txt")
+        templateWriter = New System.IO.StreamWriter(WorkingDirectory & "\template.txt")
 
         ' take the original file as Stream
         source = New FileStream(filePath, FileMode.Open, FileAccess.Read)
@@ -62,33 +61,33 @@ Public Class Form1
         ' string still writes "0,," so every line has the same field count. The save handler
         ' depends on this because it reads cells by fixed column index.
         For i = 0 To count - 1
-            test.Write((i + 1) & ",")
+            templateWriter.Write((i + 1) & ",")
             WriteString(source.Position)
             ' xUnit
             testint = r.ReadInt32()
-            test.Write(testint & ",")
+            templateWriter.Write(testint & ",")
             ' InventoryCount + Inventory (Must)
             testint = r.ReadInt32()
-            test.Write(testint & ",")
+            templateWriter.Write(testint & ",")
             testint = r.ReadInt32()
-            test.Write(testint & ",")
+            templateWriter.Write(testint & ",")
             ' Armor (Must)
             WriteString(source.Position)
             ' Officer
             If r.ReadByte() = 1 Then
                 ' Only a flag byte of exactly 1 is followed by a string. Any other value is shown
                 ' as 0, and no string bytes are consumed.
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' Drummer (may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' Bearer + Unknown 3 (Must)
             WriteString(source.Position)
@@ -98,30 +97,30 @@ Public Class Form1
 
             ' Unknown 4 + Unknown 5
             testint = r.ReadInt32()
-            test.Write(testint & ",")
+            templateWriter.Write(testint & ",")
             WriteString(source.Position)
             ' unknown 6 + gunTrain (may)
             testint = r.ReadInt32()
-            test.Write(testint & ",")
+            templateWriter.Write(testint & ",")
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' Limber (may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' artillery (may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
 
             ' unknown 14 (may) + unknown 15 (Must) + unknown 16 (may) + unknown 17+18 (Must)
@@ -129,130 +128,130 @@ Public Class Form1
                 ' The tag is 2 when four Int16 values follow, and any other value when three
                 ' follow. Example: tag 2 takes 10 bytes, any other tag takes 8. Every tag other
                 ' than 2 is shown, and later saved, as 1.
-                test.Write("2,")
-                test.Write(r.ReadInt16 & ",")
-                test.Write(r.ReadInt16 & ",")
-                test.Write(r.ReadInt16 & ",")
-                test.Write(r.ReadInt16 & ",")
+                templateWriter.Write("2,")
+                templateWriter.Write(r.ReadInt16 & ",")
+                templateWriter.Write(r.ReadInt16 & ",")
+                templateWriter.Write(r.ReadInt16 & ",")
+                templateWriter.Write(r.ReadInt16 & ",")
             Else
-                test.Write("1,")
-                test.Write(r.ReadInt16 & ",")
-                test.Write(r.ReadInt16 & ",")
-                test.Write(r.ReadInt16 & ",,")
+                templateWriter.Write("1,")
+                templateWriter.Write(r.ReadInt16 & ",")
+                templateWriter.Write(r.ReadInt16 & ",")
+                templateWriter.Write(r.ReadInt16 & ",,")
             End If
             ' unknown 19 (Must) + unknown 20 (Must) + unknown 21
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 22 (Must)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 23 (Must)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 24 (Must)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 25 (Must) + unknown 26 (may)
-            test.Write(r.ReadByte() & ",")
+            templateWriter.Write(r.ReadByte() & ",")
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 27 (may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 28 + Ammo
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 29 + unknown 30
-            test.Write(r.ReadInt16 & ",")
-            test.Write(r.ReadInt16 & ",")
+            templateWriter.Write(r.ReadInt16 & ",")
+            templateWriter.Write(r.ReadInt16 & ",")
             ' unknown 31 (Must)
             WriteString(source.Position)
             ' unknown 32(may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 33
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 34 (may)
             If r.ReadByte() = 1 Then
-                test.Write("1,")
+                templateWriter.Write("1,")
                 WriteString(source.Position)
             Else
-                test.Write("0,,")
+                templateWriter.Write("0,,")
             End If
             ' unknown 35 (may) UNSICHER!
             WriteString(source.Position)
             ' unknown 36 + unknown 37
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 38 + unknown 39
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 40 (may)
             WriteString(source.Position)
             ' unknown 41 + unknown 42
-            test.Write(r.ReadInt16 & ",")
-            test.Write(r.ReadInt16 & ",")
+            templateWriter.Write(r.ReadInt16 & ",")
+            templateWriter.Write(r.ReadInt16 & ",")
             ' unknown 43 + unknown 44 (may)
             WriteString(source.Position)
             WriteString(source.Position)
             ' unknown 45 + unknown 46
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 47-53 (everything Float), quoted so that a decimal comma stays in its field
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
-            test.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
+            templateWriter.Write("""" & r.ReadSingle() & """,")
             ' unknown 54-63
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
-            test.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' unknown 64
-            test.Write(r.ReadInt32() & vbCrLf)
+            templateWriter.Write(r.ReadInt32() & vbCrLf)
         Next
         r.Close()
         source.Close()
         ' PopulateGrid reads template.txt back from disk, so the writer must be closed, and its
         ' buffer flushed, before that call.
-        test.Close()
+        templateWriter.Close()
         PopulateGrid()
     End Sub
 
@@ -274,11 +273,11 @@ Public Class Form1
                 ' closed and the program ends, leaving a partial template.txt.
                 MsgBox(ex2.ToString)
                 source.Close()
-                test.Close()
+                templateWriter.Close()
                 End
             End Try
         Next
-        test.Write("""" & output.Replace("""", """""") & """,")
+        templateWriter.Write("""" & output.Replace("""", """""") & """,")
     End Sub
     Public Sub PopulateGrid()
         ' Without a template.txt the grid is left unchanged.
@@ -320,7 +319,7 @@ Public Class Form1
             ' Errors from these calls, and from the delete, are ignored so quitting still ends the
             ' program.
             On Error Resume Next
-            test.Close()
+            templateWriter.Close()
             source.Close()
             r.Close()
             My.Computer.FileSystem.DeleteFile(WorkingDirectory & "\template.txt")
