@@ -26,7 +26,6 @@ Public Class Form1
         dlg.Filter = "unit_stats_land|unit_stats_land"
         Dim dlgResult As DialogResult
         Dim i As Integer
-        Dim testint As Integer
 
         ' fetching results from file dialog and if something is found
         dlgResult = dlg.ShowDialog
@@ -64,13 +63,10 @@ Public Class Form1
             templateWriter.Write((i + 1) & ",")
             WriteString(source.Position)
             ' xUnit
-            testint = r.ReadInt32()
-            templateWriter.Write(testint & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' InventoryCount + Inventory (Must)
-            testint = r.ReadInt32()
-            templateWriter.Write(testint & ",")
-            testint = r.ReadInt32()
-            templateWriter.Write(testint & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             ' Armor (Must)
             WriteString(source.Position)
             ' Officer
@@ -96,12 +92,10 @@ Public Class Form1
             WriteString(source.Position)
 
             ' Unknown 4 + Unknown 5
-            testint = r.ReadInt32()
-            templateWriter.Write(testint & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             WriteString(source.Position)
             ' unknown 6 + gunTrain (may)
-            testint = r.ReadInt32()
-            templateWriter.Write(testint & ",")
+            templateWriter.Write(r.ReadInt32() & ",")
             If r.ReadByte() = 1 Then
                 templateWriter.Write("1,")
                 WriteString(source.Position)
